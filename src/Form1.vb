@@ -60,7 +60,7 @@ Public Class Form1
         Return (returnValue)
     End Function
     Function convertTextToUShort(ByVal convertText As String, ByVal minVal As UShort, ByVal maxVal As UShort) As UShort
-        Dim TestValue As Long, returnValue As UShort
+        Dim TestValue As Double, returnValue As UShort
         TestValue = Val(convertText)
         If TestValue > UInt16.MaxValue Then
             convertText = UInt16.MaxValue.ToString
@@ -79,7 +79,7 @@ Public Class Form1
         Return (returnValue)
     End Function
     Function convertTextToUInteger(ByVal convertText As String, ByVal minVal As Integer, ByVal maxVal As Integer) As Integer
-        Dim TestValue As Long, returnValue As Integer
+        Dim TestValue As Double, returnValue As UInteger
         TestValue = Val(convertText)
         If TestValue > UInt32.MaxValue Then
             convertText = UInt32.MaxValue.ToString

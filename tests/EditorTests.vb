@@ -105,10 +105,16 @@ Public Class EditorTests
         Assert.Equal("65535", Editor.monsHP.Text)
         Leave(Editor.monsGems, "-1")
         Assert.Equal("0", Editor.monsGems.Text)
+        Leave(Editor.monsHP, "9e99")
+        Assert.Equal("65535", Editor.monsHP.Text)
         Leave(Editor.monsExp, "999999999")
         Assert.Equal("999999999", Editor.monsExp.Text)
         Leave(Editor.monsGold, "-3")
         Assert.Equal("0", Editor.monsGold.Text)
+        Leave(Editor.monsGold, "3e9")
+        Assert.Equal("2147483647", Editor.monsGold.Text)
+        Leave(Editor.monsExp, "1e19")
+        Assert.Equal("2147483647", Editor.monsExp.Text)
     End Sub
 
     <Fact>
