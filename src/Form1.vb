@@ -311,9 +311,7 @@ failedToFindMonFile:
 
     Sub SaveFile(ByVal fileNum As Short, ByVal numMons As Byte, ByRef data() As Byte)
         Dim tempLoop As Integer
-        Dim tempEDIT As Byte
         For tempLoop = 0 To numMons - 1
-            tempEDIT = data(tempLoop)
             FilePut(fileNum, data(tempLoop), tempLoop + 1)
         Next
     End Sub
@@ -489,19 +487,13 @@ failedToFindMonFile:
         monSpec(curMons) = monsSpec.SelectedIndex
     End Sub
     Private Sub ChangeValueZeroToMillions(ByVal sender As Object, ByVal e As EventArgs) Handles monsGold.Leave, monsExp.Leave
-        Dim temp1 As Integer
-        temp1 = convertTextToUInteger(sender.Text, 0, Int32.MaxValue)
-        sender.Text = Trim(Str(temp1))
+        sender.Text = Trim(Str(convertTextToUInteger(sender.Text, 0, Int32.MaxValue)))
     End Sub
     Private Sub ChangeValueZeroToThousands(ByVal sender As Object, ByVal e As EventArgs) Handles monsHP.Leave, monsGems.Leave
-        Dim temp2 As Integer
-        temp2 = convertTextToUShort(sender.Text, 0, UInt16.MaxValue)
-        sender.Text = Trim(Str(temp2))
+        sender.Text = Trim(Str(convertTextToUShort(sender.Text, 0, UInt16.MaxValue)))
     End Sub
     Private Sub ChangeValueOneByte(ByVal sender As Object, ByVal e As EventArgs) Handles monsAC.Leave, monsSpd.Leave, monsPhys.Leave, monsFire.Leave, monsCold.Leave, monsElec.Leave, monsAcid.Leave, monsEner.Leave, monsMagi.Leave, monsNumA.Leave, monsDmgS.Leave, monsDmgN.Leave, monsHitB.Leave, MonsRang.Leave, monsTrea.Leave
-        Dim temp3 As Integer
-        temp3 = convertTextToByte(sender.Text, 0, 255)
-        sender.Text = Trim(Str(temp3))
+        sender.Text = Trim(Str(convertTextToByte(sender.Text, 0, 255)))
     End Sub
     Private Sub editMonster_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editMonster.SelectedIndexChanged
         If ChangeDataLock = False Then
