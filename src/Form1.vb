@@ -493,7 +493,7 @@ failedToFindMonFile:
         sender.Text = Trim(Str(convertTextToUShort(sender.Text, 0, UInt16.MaxValue)))
     End Sub
     Private Sub ChangeValueOneByte(ByVal sender As Object, ByVal e As EventArgs) Handles monsAC.Leave, monsSpd.Leave, monsPhys.Leave, monsFire.Leave, monsCold.Leave, monsElec.Leave, monsAcid.Leave, monsEner.Leave, monsMagi.Leave, monsNumA.Leave, monsDmgS.Leave, monsDmgN.Leave, monsHitB.Leave, MonsRang.Leave, monsTrea.Leave
-        sender.Text = Trim(Str(convertTextToByte(sender.Text, 0, 255)))
+        sender.Text = Trim(Str(convertTextToByte(sender.Text, 0, Byte.MaxValue)))
     End Sub
     Private Sub editMonster_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editMonster.SelectedIndexChanged
         If ChangeDataLock = False Then
